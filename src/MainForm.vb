@@ -3,6 +3,8 @@ Imports System.Threading
 
 Public Class MainForm
 
+    Private Delegate Sub UiAction()
+
 #Region "Local Sub's and Functions"
 
 #Region "CheckFolder_sub"
@@ -298,7 +300,7 @@ Public Class MainForm
     End Sub
 
     Private Sub AboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
-        My.Forms.AboutBox1.ShowDialog()
+        My.Forms.AboutBox.ShowDialog()
     End Sub
 
     Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
