@@ -1,0 +1,76 @@
+Imports Uninstaller
+
+Public Class ProfileCheckTests
+
+    <Fact>
+    Sub LoadedWindowReportsTheProfileAndItsPath()
+        Dim folder As String = MakeLocalData(True)
+        Using form As New MainForm()
+            form.Show()
+            Assert.Equal({"Checking Google Chrome data folder....", "User profile found", "Checking Chrome Data Folder....", "Chrome Data Folder found"}, Lines(form))
+            Assert.Equal("Selected user : " & folder & Path.DirectorySeparatorChar, form.StatusLabel.Text)
+            Assert.True(form.DeleteDirectoryButton.Enabled AndAlso form.DeleteFileButton.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub WithoutProfileBothButtonsAreDisabled()
+        MakeLocalData(False)
+        Using form As New MainForm()
+            form.Show()
+            Assert.Equal("User profile not found", Lines(form).Last())
+            Assert.Equal("User profile not found.", form.StatusLabel.Text)
+            Assert.False(form.DeleteDirectoryButton.Enabled OrElse form.DeleteFileButton.Enabled)
+        End Using
+    End Sub
+
+End Class
+
+Public Class DeleteWorkerTests
+
+    <Fact>
+    Sub CacheFolderIsDeletedWithAllThatItHolds()
+        Dim cache As String = Path.Combine(MakeLocalData(True), "Cache1")
+        Directory.CreateDirectory(Path.Combine(cache, "data"))
+        File.WriteAllText(Path.Combine(cache, "data", "f_000001"), "x")
+        Using form As New MainForm()
+            form.Show()
+            RunWorker(AddressOf form.DeleteDirectoryWorker)
+            Assert.False(Directory.Exists(cache))
+            Assert.Equal("Cache has been deleted", Lines(form).Last())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub MissingCacheFolderIsReported()
+        MakeLocalData(True)
+        Using form As New MainForm()
+            form.Show()
+            RunWorker(AddressOf form.DeleteDirectoryWorker)
+            Assert.Equal("Cache folder not found", Lines(form).Last())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CookiesFileIsDeleted()
+        Dim cookies As String = Path.Combine(MakeLocalData(True), "Cookies")
+        File.WriteAllText(cookies, "x")
+        Using form As New MainForm()
+            form.Show()
+            RunWorker(AddressOf form.DeleteFileWorker)
+            Assert.False(File.Exists(cookies))
+            Assert.Equal("Cookies has been deleted", Lines(form).Last())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub MissingCookiesFileIsReported()
+        MakeLocalData(True)
+        Using form As New MainForm()
+            form.Show()
+            RunWorker(AddressOf form.DeleteFileWorker)
+            Assert.Equal("Cookies folder not found", Lines(form).Last())
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,27 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Points the local application data folder at a new temporary folder, with or without a Chrome profile in it.
+Module Profile
+
+    Function MakeLocalData(withProfile As Boolean) As String
+        Dim localData As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim folder As String = Path.Combine(localData, "Google", "Chrome", "User Data", "Default")
+        Directory.CreateDirectory(If(withProfile, folder, localData))
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", localData)
+        Return folder
+    End Function
+
+    ' Runs a worker on a background thread, as the window does, and pumps messages until it ends.
+    Sub RunWorker(work As Threading.ThreadStart)
+        Dim th As New Threading.Thread(work)
+        th.Start()
+        While th.IsAlive
+            Application.DoEvents()
+        End While
+    End Sub
+
+    Function Lines(form As Uninstaller.MainForm) As String()
+        Return form.ResultList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+End Module
