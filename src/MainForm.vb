@@ -47,12 +47,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Data Folder....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Data Folder found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Data Folder not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.DirectoryExists(AppLocation.User) Then
+            Me.ResultList.Items.Add("Chrome Data Folder found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Data Folder not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         ' check cache start here
         Call Verifier.CheckUserFolder()
@@ -62,12 +64,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Cache Folder....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Cache Folder found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Cache Folder not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.DirectoryExists(AppLocation.User & "Cache") Then
+            Me.ResultList.Items.Add("Chrome Cache Folder found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Cache Folder not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
 
         Call Verifier.CheckUserFolder()
@@ -77,12 +81,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Cookies Folder....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Cookies Folder found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Cookies Folder not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "Cookies") Then
+            Me.ResultList.Items.Add("Chrome Cookies Folder found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Cookies Folder not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         Call Verifier.CheckUserFolder()
         Me.StatusLabel.Text = "Selected user : " & AppLocation.User
@@ -91,12 +97,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Current Session File....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Current Session File found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Chrome Current Session File not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "Current Session") Then
+            Me.ResultList.Items.Add("Chrome Current Session File found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Chrome Current Session File not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         Call Verifier.CheckUserFolder()
         Me.StatusLabel.Text = "Selected user : " & AppLocation.User
@@ -105,12 +113,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Current Tabs File....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Current Tabs File found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Current Tabs File not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "Current Tabs") Then
+            Me.ResultList.Items.Add("Chrome Current Tabs File found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Current Tabs File not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         Call Verifier.CheckUserFolder()
         Me.StatusLabel.Text = "Selected user : " & AppLocation.User
@@ -119,12 +129,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome History File....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome History File found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome History File not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "History") Then
+            Me.ResultList.Items.Add("Chrome History File found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome History File not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         Call Verifier.CheckUserFolder()
         Me.StatusLabel.Text = "Selected user : " & AppLocation.User
@@ -133,12 +145,14 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome Web Data File....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome Web Data File found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome Web Data File not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
-        Me.DeleteFileButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "Web Data") Then
+            Me.ResultList.Items.Add("Chrome Web Data File found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome Web Data File not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+            Me.DeleteFileButton.Enabled = False
+        End If
 
         Call Verifier.CheckUserFolder()
         Me.StatusLabel.Text = "Selected user : " & AppLocation.User
@@ -147,11 +161,13 @@ Public Class MainForm
 
         Me.ResultList.Items.Add("Checking Chrome History Journal File....").ImageIndex = 0
 
-        Me.ResultList.Items.Add("Chrome History Journal File found").ImageIndex = 1
-
-        Me.ResultList.Items.Add("Chrome History Journal File not found").ImageIndex = 2
-        Me.StatusLabel.Text = "Cache folder not found."
-        Me.DeleteDirectoryButton.Enabled = False
+        If My.Computer.FileSystem.FileExists(AppLocation.User & "History-journal") Then
+            Me.ResultList.Items.Add("Chrome History Journal File found").ImageIndex = 1
+        Else
+            Me.ResultList.Items.Add("Chrome History Journal File not found").ImageIndex = 2
+            Me.StatusLabel.Text = "Cache folder not found."
+            Me.DeleteDirectoryButton.Enabled = False
+        End If
     End Sub
 
     Private Sub DeleteOperation(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteDirectoryButton.Click

@@ -24,6 +24,27 @@ Public Class ProfileCheckTests
         End Using
     End Sub
 
+    <Fact>
+    Sub FullCheckReportsWhatIsThereAsFoundAndWhatIsMissingAsNotFound()
+        Dim folder As String = MakeLocalData(True)
+        Directory.CreateDirectory(Path.Combine(folder, "Cache"))
+        For Each name In {"Cookies", "Current Session", "Current Tabs", "History", "Web Data", "History-journal"}
+            File.WriteAllText(Path.Combine(folder, name), "x")
+        Next
+        Using form As New MainForm()
+            form.Show()
+            form.RefreshAllItems()
+            Assert.DoesNotContain(Lines(form), Function(line) line.EndsWith("not found"))
+            Assert.StartsWith("Selected user : ", form.StatusLabel.Text)
+            Assert.True(form.DeleteDirectoryButton.Enabled AndAlso form.DeleteFileButton.Enabled)
+
+            File.Delete(Path.Combine(folder, "History"))
+            form.RefreshAllItems()
+            Assert.Equal({"Chrome History File not found"}, Lines(form).Where(Function(line) line.EndsWith("not found")))
+            Assert.False(form.DeleteDirectoryButton.Enabled OrElse form.DeleteFileButton.Enabled)
+        End Using
+    End Sub
+
 End Class
 
 Public Class DeleteWorkerTests
