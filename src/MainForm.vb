@@ -242,9 +242,9 @@ Public Class MainForm
 
     Public Sub DeleteDirectoryWorker()
 
-        If My.Computer.FileSystem.DirectoryExists(AppLocation.User & "Cache1") Then
+        If My.Computer.FileSystem.DirectoryExists(AppLocation.User & "Cache") Then
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache folder found").ImageIndex = 0))
-            My.Computer.FileSystem.DeleteDirectory(AppLocation.User & "Cache1", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            My.Computer.FileSystem.DeleteDirectory(AppLocation.User & "Cache", FileIO.DeleteDirectoryOption.DeleteAllContents)
 
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache has been deleted").ImageIndex = 0))
 

@@ -51,7 +51,7 @@ Public Class DeleteWorkerTests
 
     <Fact>
     Sub CacheFolderIsDeletedWithAllThatItHolds()
-        Dim cache As String = Path.Combine(MakeLocalData(True), "Cache1")
+        Dim cache As String = Path.Combine(MakeLocalData(True), "Cache")
         Directory.CreateDirectory(Path.Combine(cache, "data"))
         File.WriteAllText(Path.Combine(cache, "data", "f_000001"), "x")
         Using form As New MainForm()
