@@ -244,9 +244,13 @@ Public Class MainForm
 
         If My.Computer.FileSystem.DirectoryExists(AppLocation.User & "Cache") Then
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache folder found").ImageIndex = 0))
-            My.Computer.FileSystem.DeleteDirectory(AppLocation.User & "Cache", FileIO.DeleteDirectoryOption.DeleteAllContents)
+            Try
+                My.Computer.FileSystem.DeleteDirectory(AppLocation.User & "Cache", FileIO.DeleteDirectoryOption.DeleteAllContents)
 
-            Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache has been deleted").ImageIndex = 0))
+                Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache has been deleted").ImageIndex = 0))
+            Catch ex As Exception
+                Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache could not be deleted").ImageIndex = 2))
+            End Try
 
 
         Else
@@ -262,9 +266,13 @@ Public Class MainForm
 
         If My.Computer.FileSystem.FileExists(AppLocation.User & "Cookies") Then
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cookies folder found").ImageIndex = 0))
-            My.Computer.FileSystem.DeleteFile(AppLocation.User & "Cookies")
+            Try
+                My.Computer.FileSystem.DeleteFile(AppLocation.User & "Cookies")
 
-            Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cookies has been deleted").ImageIndex = 0))
+                Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cookies has been deleted").ImageIndex = 0))
+            Catch ex As Exception
+                Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cookies could not be deleted").ImageIndex = 2))
+            End Try
 
         Else
 

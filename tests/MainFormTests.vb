@@ -94,4 +94,29 @@ Public Class DeleteWorkerTests
         End Using
     End Sub
 
+    <Fact>
+    Sub FilesTheBrowserHoldsAreReportedAsNotDeleted()
+        Dim folder As String = MakeLocalData(True)
+        Dim cacheFile As String = Path.Combine(folder, "Cache", "data_0")
+        Dim cookies As String = Path.Combine(folder, "Cookies")
+        Directory.CreateDirectory(Path.GetDirectoryName(cacheFile))
+        File.WriteAllText(cacheFile, "x")
+        File.WriteAllText(cookies, "x")
+        Hold(cacheFile, True)
+        Hold(cookies, True)
+        Try
+            Using form As New MainForm()
+                form.Show()
+                RunWorker(AddressOf form.DeleteDirectoryWorker)
+                Assert.Equal("Cache could not be deleted", Lines(form).Last())
+                RunWorker(AddressOf form.DeleteFileWorker)
+                Assert.Equal("Cookies could not be deleted", Lines(form).Last())
+                Assert.True(File.Exists(cookies))
+            End Using
+        Finally
+            Hold(cacheFile, False)
+            Hold(cookies, False)
+        End Try
+    End Sub
+
 End Class

@@ -20,6 +20,12 @@ Module Profile
         End While
     End Sub
 
+    ' Keeps a file from being deleted, as a running browser does on Windows: the immutable flag stops root, a read-only folder other users.
+    Sub Hold(file As String, held As Boolean)
+        Diagnostics.Process.Start("chattr", If(held, "+i """, "-i """) & file & """").WaitForExit()
+        Diagnostics.Process.Start("chmod", If(held, "a-w """, "u+w """) & Path.GetDirectoryName(file) & """").WaitForExit()
+    End Sub
+
     Function Lines(form As Uninstaller.MainForm) As String()
         Return form.ResultList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
     End Function
