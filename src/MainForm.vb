@@ -199,7 +199,6 @@ Public Class MainForm
             Me.ResultList.Items.Add("Deletion interrupted").ImageIndex = 0
 
         End If
-        Me.Progress.MarqueeAnimationSpeed = 0
 
     End Sub
 
@@ -231,7 +230,6 @@ Public Class MainForm
             Me.ResultList.Items.Add("Removal interrupted").ImageIndex = 0
 
         End If
-        Me.Progress.MarqueeAnimationSpeed = 0
 
     End Sub
 
@@ -259,6 +257,11 @@ Public Class MainForm
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cache folder not found").ImageIndex = 0))
 
         End If
+        Me.Invoke(New UiAction(Sub()
+                                   Me.Progress.MarqueeAnimationSpeed = 0
+                                   Me.DeleteDirectoryButton.Enabled = True
+                                   Me.DeleteFileButton.Enabled = True
+                               End Sub))
     End Sub
 
 
@@ -280,6 +283,10 @@ Public Class MainForm
             Me.ResultList.Invoke(New UiAction(Sub() Me.ResultList.Items.Add("Cookies folder not found").ImageIndex = 0))
 
         End If
+        Me.Invoke(New UiAction(Sub()
+                                   Me.Progress.MarqueeAnimationSpeed = 0
+                                   Me.DeleteFileButton.Enabled = True
+                               End Sub))
     End Sub
 
     Private Sub Eraser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
