@@ -289,7 +289,7 @@ Public Class MainForm
                                End Sub))
     End Sub
 
-    Private Sub Eraser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         Call ReloadItems()
